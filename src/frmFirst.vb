@@ -47,8 +47,8 @@ Public Class frmFirst
         ' Without the wait flag MCI plays in the background, so loading goes on while the intro
         ' sounds.
         ret = mciSendString(aliascmd, retstr, 0, 0)
-        pJaltato.Image = Image.FromFile(Application.StartupPath + "\images\jaltato_logo.JPG")
-        pH.Image = Image.FromFile(Application.StartupPath + "\images\dalveto.JPG")
+        pJaltato.Image = Image.FromFile(Application.StartupPath + "/images/jaltato_logo.JPG")
+        pH.Image = Image.FromFile(Application.StartupPath + "/images/dalveto.JPG")
         lbl1.Text = "Students: " + ControlChars.NewLine + "Mr. Alan Brown" + ControlChars.NewLine + "Mrs. Carol White" + ControlChars.NewLine + "Mr. David Green"
         ' With Timer1 at 1000 ms, 10 ticks keep the splash up for about 10 seconds.
         mn = 10

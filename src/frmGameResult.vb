@@ -1,0 +1,10 @@
+Public Class frmGameResult
+
+    Public Sub New()
+        MyBase.New()
+
+        'This call is required by the Windows Form Designer.
+        InitializeComponent()
+
+    End Sub
+End Class
