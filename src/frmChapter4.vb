@@ -114,7 +114,7 @@ Public Class frmChapter4
         lblLes_hide.Text = rst.Fields("les_title").Value
         lblLesson.Text = ""
         lblLesson.Text = lblLes_hide.Text
-        picArticle.Image = System.Drawing.Image.FromFile(Application.StartupPath & "\images\" & lblImg_hide.Text)
+        picArticle.Image = System.Drawing.Image.FromFile(Application.StartupPath & "/images/" & lblImg_hide.Text)
         txtPicDesc.Text = rst.Fields("desc").Value
         ' Stores the mp3 path for the Read and Stop buttons, which send it to MCI.
         getSound = Application.StartupPath & "\reading\" & rst.Fields("getLink").Value & ".mp3"
@@ -152,7 +152,7 @@ Public Class frmChapter4
         rst.MoveNext()
         ' At the last picture, step back so the last one stays shown.
         If rst.EOF Then rst.MovePrevious()
-        picArticle.Image = System.Drawing.Image.FromFile(Application.StartupPath & "\images\" & rst.Fields("filename").Value)
+        picArticle.Image = System.Drawing.Image.FromFile(Application.StartupPath & "/images/" & rst.Fields("filename").Value)
         txtPicDesc.Text = rst.Fields("desc").Value
     End Sub
 
@@ -162,7 +162,7 @@ Public Class frmChapter4
         ' At the first picture, step forward so the first one stays shown.
         If rst.BOF Then rst.MoveNext()
 
-        picArticle.Image = System.Drawing.Image.FromFile(Application.StartupPath & "\images\" & rst.Fields("filename").Value)
+        picArticle.Image = System.Drawing.Image.FromFile(Application.StartupPath & "/images/" & rst.Fields("filename").Value)
         txtPicDesc.Text = rst.Fields("desc").Value
     End Sub
 #End Region

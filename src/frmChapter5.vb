@@ -112,7 +112,7 @@ Public Class frmChapter5
         lblLes_hide.Text = CStr(rst.Fields("les_title").Value)
         txtLesTitle.Text = ""
         txtLesTitle.Text = lblLes_hide.Text
-        picLes.Image = Image.FromFile(Windows.Forms.Application.StartupPath & "\images\conversation\" & CStr(rst.Fields("getLink").Value))
+        picLes.Image = Image.FromFile(Windows.Forms.Application.StartupPath & "/images/conversation/" & CStr(rst.Fields("getLink").Value))
         getIntro = CStr(rst.Fields("article").Value)
         txtVocabulary.Text = rst.Fields("vocabulary").Value
         conInBox()
@@ -124,12 +124,12 @@ Public Class frmChapter5
     ''' </summary>
     Public Sub conInBox()
         If Not rst.EOF Then
-            pic_con1.Image = Image.FromFile(Windows.Forms.Application.StartupPath & "\images\conversation\" & CStr(rst.Fields("filename").Value))
+            pic_con1.Image = Image.FromFile(Windows.Forms.Application.StartupPath & "/images/conversation/" & CStr(rst.Fields("filename").Value))
             txtCon1.Text = CStr(rst.Fields("desc").Value)
             sound1 = Application.StartupPath & "\conversation\" & CStr(rst.Fields("getSound").Value) & ".mp3"
             rst.MoveNext()
             If Not rst.EOF Then
-                pic_con2.Image = Image.FromFile(Windows.Forms.Application.StartupPath & "\images\conversation\" & CStr(rst.Fields("filename").Value))
+                pic_con2.Image = Image.FromFile(Windows.Forms.Application.StartupPath & "/images/conversation/" & CStr(rst.Fields("filename").Value))
                 txtCon2.Text = CStr(rst.Fields("desc").Value)
                 sound2 = Application.StartupPath & "\conversation\" & CStr(rst.Fields("getSound").Value) & ".mp3"
             End If

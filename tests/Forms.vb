@@ -2,11 +2,18 @@ Imports System.Reflection
 
 ''' <summary>Helpers that drive the program's forms through their own events.</summary>
 Public Module Forms
+    Private Const Hidden As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
+
     ''' <summary>Raises a timer's Tick event, as the message loop does when its interval is up.</summary>
     Public Sub Tick(ByVal timer As Timer, ByVal count As Integer)
         For i As Integer = 1 To count
-            GetType(Timer).GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(timer, {EventArgs.Empty})
+            GetType(Timer).GetMethod("OnTick", Hidden).Invoke(timer, {EventArgs.Empty})
         Next
+    End Sub
+
+    ''' <summary>Raises a control's Click event, as a mouse click does.</summary>
+    Public Sub Click(ByVal control As Control)
+        GetType(Control).GetMethod("OnClick", Hidden).Invoke(control, {EventArgs.Empty})
     End Sub
 
     ''' <summary>The main window, shown once and kept open: its Disposed handler ends the process.</summary>
@@ -20,4 +27,31 @@ Public Module Forms
             Return open
         End Get
     End Property
+
+    ''' <summary>Runs an action that opens a form and gives back the newest open form of that type.</summary>
+    Public Function Opened(Of T As Form)(ByVal action As Action) As T
+        action()
+        Return Application.OpenForms.OfType(Of T)().Last()
+    End Function
+
+    ''' <summary>
+    ''' Runs an action that shows a message box, answers it with the given button once it shows and
+    ''' gives back its text (Nothing when none showed).
+    ''' </summary>
+    Public Function Answer(ByVal result As DialogResult, ByVal action As Action) As String
+        Dim text As String = Nothing
+        Dim timer As New Timer With {.Interval = 20}
+        AddHandler timer.Tick, Sub()
+                                   Dim box = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType().Name = "MessageBoxForm")
+                                   If box IsNot Nothing Then
+                                       timer.Stop()
+                                       text = CStr(box.GetType().GetField("msgbox_text", Hidden).GetValue(box))
+                                       box.DialogResult = result
+                                   End If
+                               End Sub
+        timer.Start()
+        action()
+        timer.Dispose()
+        Return text
+    End Function
 End Module
