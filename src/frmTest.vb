@@ -143,7 +143,7 @@ Public Class frmTest
             ' Image.FromFile throws if the file is missing and keeps the file locked while the
             ' image is alive. getImg holds these images so a box can be restored after a failed
             ' drag.
-            getImg(i) = System.Drawing.Image.FromFile(Application.StartupPath & "\images\test\" & getPic(i) & ".jpg")
+            getImg(i) = System.Drawing.Image.FromFile(Application.StartupPath & "/images/test/" & getPic(i) & ".jpg")
         Next
         p1.Image = getImg(0)
         p2.Image = getImg(1)
@@ -1426,7 +1426,7 @@ Public Class frmTest
             Case Is > 50
                 Return "Passed! But you must try one by one with Chapter 1." & vbCrLf & _
                 "Your score is " & CStr(sc)
-            Case Is < 50
+            Case Is <= 50
                 Return "Failed! Try and don't be shy about that because Khmer Language is also difficult." & vbCrLf & _
                 "Your score is " & CStr(sc)
             Case Else

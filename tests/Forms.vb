@@ -4,16 +4,21 @@ Imports System.Reflection
 Public Module Forms
     Private Const Hidden As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
 
+    ''' <summary>Raises an event through its On method, as the message loop does for a user's action.</summary>
+    Public Sub Raise(ByVal target As Object, ByVal onEvent As String, ByVal args As EventArgs)
+        target.GetType().GetMethod(onEvent, Hidden, Nothing, {args.GetType()}, Nothing).Invoke(target, {args})
+    End Sub
+
     ''' <summary>Raises a timer's Tick event, as the message loop does when its interval is up.</summary>
     Public Sub Tick(ByVal timer As Timer, ByVal count As Integer)
         For i As Integer = 1 To count
-            GetType(Timer).GetMethod("OnTick", Hidden).Invoke(timer, {EventArgs.Empty})
+            Raise(timer, "OnTick", EventArgs.Empty)
         Next
     End Sub
 
     ''' <summary>Raises a control's Click event, as a mouse click does.</summary>
     Public Sub Click(ByVal control As Control)
-        GetType(Control).GetMethod("OnClick", Hidden).Invoke(control, {EventArgs.Empty})
+        Raise(control, "OnClick", EventArgs.Empty)
     End Sub
 
     ''' <summary>The main window, shown once and kept open: its Disposed handler ends the process.</summary>
