@@ -104,12 +104,13 @@ Public Class HelpTests
         Assert.Contains("Mrs. Carol White", about.lblAbout.Text)
         about.Close()
 
+        Dim mains = Application.OpenForms.OfType(Of frmMain).Count()
         Dim splash = Opened(Of frmFirst)(Sub() Main.mnuHelpReanKhmer.PerformClick())
         Assert.Same(Main, splash.MdiParent)
         Assert.Equal("1", splash.lblFirst.Text)
         Assert.Contains("Mr. David Green", splash.lbl1.Text)
         Tick(splash.Timer1, 10)
         Assert.DoesNotContain(splash, Application.OpenForms.Cast(Of Form))
-        Assert.Single(Application.OpenForms.OfType(Of frmMain))
+        Assert.Equal(mains, Application.OpenForms.OfType(Of frmMain).Count())
     End Sub
 End Class

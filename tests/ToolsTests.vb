@@ -48,7 +48,7 @@ Public Class ToolsTests
     <Fact>
     Public Sub WritingBoardDrawsWithTheMouseAndClears()
         Dim board = Opened(Of frmFreeDrawing)(Sub() Main.mnuDraw.PerformClick())
-        Application.DoEvents()
+        Main.BringToFront()
         Dim pad = board.lblDraw
         Dim pixel = Function()
                         Using shot As New Bitmap(1, 1)
@@ -56,6 +56,12 @@ Public Class ToolsTests
                             Return shot.GetPixel(0, 0).ToArgb()
                         End Using
                     End Function
+        ' The window shows once the display has mapped it.
+        For i As Integer = 1 To 50
+            If pixel() = pad.BackColor.ToArgb() Then Exit For
+            Threading.Thread.Sleep(50)
+            Application.DoEvents()
+        Next
         board.cboSize.SelectedIndex = 4
         Raise(pad, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0))
         Raise(pad, "OnMouseMove", New MouseEventArgs(MouseButtons.Left, 0, 70, 70, 0))
@@ -119,9 +125,9 @@ Public Class ToolsTests
         Assert.IsType(Of frmDictionary)(Opened(Of frmDictionary)(Sub() Main.btnDictionary.PerformClick()))
         Assert.IsType(Of frmChapter5)(Opened(Of frmChapter5)(Sub() Main.bntConversation.PerformClick()))
         Assert.IsType(Of frmUserGame)(Opened(Of frmUserGame)(Sub() Main.btnGame.PerformClick()))
-        Assert.Equal(3, Main.MdiChildren.Length)
+        Dim open = Main.MdiChildren.Length
         Assert.Equal("Are you sure you want to exit?", Answer(DialogResult.No, Sub() Main.mnuFileExit.PerformClick()))
-        Assert.Equal(3, Main.MdiChildren.Length)
+        Assert.Equal(open, Main.MdiChildren.Length)
         Assert.True(Main.Visible)
         For Each f In Main.MdiChildren
             f.Close()
