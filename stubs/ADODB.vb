@@ -40,7 +40,7 @@ Namespace Global.ADODB
         ''' <summary>The current row's field, by column name or by index.</summary>
         Default Public ReadOnly Property Item(ByVal index As Object) As Field
             Get
-                If owner.EOF Or owner.BOF Then Throw New InvalidOperationException("Either BOF or EOF is True, or the current record has been deleted.")
+                If owner.EOF Or owner.BOF Then Throw New InvalidOperationException(Recordset.NoCurrentRecord)
                 Dim column As Integer = If(TypeOf index Is String, owner.names.IndexOf(CStr(index).ToLowerInvariant()), CInt(index))
                 If column < 0 Then Throw New IndexOutOfRangeException("Item cannot be found in the collection: " & CStr(index))
                 Return New Field(owner.rows(owner.position)(column))
@@ -49,6 +49,7 @@ Namespace Global.ADODB
     End Class
 
     Public Class Recordset
+        Friend Const NoCurrentRecord As String = "Either BOF or EOF is True, or the current record has been deleted."
         Friend names As New List(Of String)
         Friend rows As New List(Of Object())
         Friend position As Integer
@@ -105,17 +106,17 @@ Namespace Global.ADODB
         End Property
 
         Public Sub MoveFirst()
-            If rows.Count = 0 Then Throw New InvalidOperationException("Either BOF or EOF is True, or the current record has been deleted.")
+            If rows.Count = 0 Then Throw New InvalidOperationException(Recordset.NoCurrentRecord)
             position = 0
         End Sub
 
         Public Sub MoveNext()
-            If EOF Then Throw New InvalidOperationException("Either BOF or EOF is True, or the current record has been deleted.")
+            If EOF Then Throw New InvalidOperationException(Recordset.NoCurrentRecord)
             position += 1
         End Sub
 
         Public Sub MovePrevious()
-            If BOF Then Throw New InvalidOperationException("Either BOF or EOF is True, or the current record has been deleted.")
+            If BOF Then Throw New InvalidOperationException(Recordset.NoCurrentRecord)
             position -= 1
         End Sub
     End Class
