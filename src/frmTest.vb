@@ -630,27 +630,27 @@ Public Class frmTest
     ''' its image and its Tag.
     ''' </summary>
     Private Sub pic1_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles pic1.DragDrop
-        pic1.Image = e.Data.GetData(DataFormats.Bitmap)
+        pic1.Image = e.Data.GetData(GetType(Bitmap))
         pic1.Tag = gCh
     End Sub
 
     Private Sub pic2_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles pic2.DragDrop
-        pic2.Image = e.Data.GetData(DataFormats.Bitmap)
+        pic2.Image = e.Data.GetData(GetType(Bitmap))
         pic2.Tag = gCh
     End Sub
 
     Private Sub pic3_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles pic3.DragDrop
-        pic3.Image = e.Data.GetData(DataFormats.Bitmap)
+        pic3.Image = e.Data.GetData(GetType(Bitmap))
         pic3.Tag = gCh
     End Sub
 
     Private Sub pic4_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles pic4.DragDrop
-        pic4.Image = e.Data.GetData(DataFormats.Bitmap)
+        pic4.Image = e.Data.GetData(GetType(Bitmap))
         pic4.Tag = gCh
     End Sub
 
     Private Sub pic5_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles pic5.DragDrop
-        pic5.Image = e.Data.GetData(DataFormats.Bitmap)
+        pic5.Image = e.Data.GetData(GetType(Bitmap))
         pic5.Tag = gCh
     End Sub
 
@@ -906,7 +906,7 @@ Public Class frmTest
     End Sub
 
     Private Sub pic1_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles pic1.DragEnter
-        If e.Data.GetDataPresent(DataFormats.Bitmap) Then
+        If e.Data.GetDataPresent(GetType(Bitmap)) Then
             e.Effect = DragDropEffects.Copy
         Else
             e.Effect = DragDropEffects.None
@@ -915,7 +915,7 @@ Public Class frmTest
     End Sub
 
     Private Sub pic2_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles pic2.DragEnter
-        If e.Data.GetDataPresent(DataFormats.Bitmap) Then
+        If e.Data.GetDataPresent(GetType(Bitmap)) Then
             e.Effect = DragDropEffects.Copy
         Else
             e.Effect = DragDropEffects.None
@@ -924,7 +924,7 @@ Public Class frmTest
     End Sub
 
     Private Sub pic3_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles pic3.DragEnter
-        If e.Data.GetDataPresent(DataFormats.Bitmap) Then
+        If e.Data.GetDataPresent(GetType(Bitmap)) Then
             e.Effect = DragDropEffects.Copy
         Else
             e.Effect = DragDropEffects.None
@@ -933,7 +933,7 @@ Public Class frmTest
     End Sub
 
     Private Sub pic4_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles pic4.DragEnter
-        If e.Data.GetDataPresent(DataFormats.Bitmap) Then
+        If e.Data.GetDataPresent(GetType(Bitmap)) Then
             e.Effect = DragDropEffects.Copy
         Else
             e.Effect = DragDropEffects.None
@@ -942,7 +942,7 @@ Public Class frmTest
     End Sub
 
     Private Sub pic5_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles pic5.DragEnter
-        If e.Data.GetDataPresent(DataFormats.Bitmap) Then
+        If e.Data.GetDataPresent(GetType(Bitmap)) Then
             e.Effect = DragDropEffects.Copy
         Else
             e.Effect = DragDropEffects.None

@@ -112,13 +112,16 @@ Public Class PracticeTests
         Return Enumerable.Range(1, 33).Select(Function(i) CType(test.Controls.Find("p" & i, True)(0), PictureBox)).Where(Function(p) CInt(p.Tag) = group).ToArray()
     End Function
 
-    ''' <summary>Drags each tile onto the next slot, as the mouse does: it enters the tile, then drops.</summary>
+    ''' <summary>Drags each tile onto the next slot, as the mouse does: it enters the tile, carries its image to the slot, which must take it, then drops.</summary>
     Private Sub Drop(ByVal test As frmTest, ByVal ParamArray tiles As PictureBox())
         test.cmdClear.PerformClick()
         For i As Integer = 0 To tiles.Length - 1
             Dim slot = test.Controls.Find("pic" & (i + 1), True)(0)
             Raise(tiles(i), "OnMouseEnter", EventArgs.Empty)
-            Raise(slot, "OnDragDrop", New DragEventArgs(New DataObject(DataFormats.Bitmap, tiles(i).Image), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
+            Dim drag As New DragEventArgs(New DataObject(tiles(i).Image), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.None)
+            Raise(slot, "OnDragEnter", drag)
+            Assert.Equal(DragDropEffects.Copy, drag.Effect)
+            Raise(slot, "OnDragDrop", drag)
         Next
     End Sub
 
