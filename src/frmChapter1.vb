@@ -41,7 +41,9 @@ Public Class frmChapter1
         If (isDown = True) Then
             ' Strokes are drawn straight onto the label and are not kept. A repaint of lblDraw
             ' wipes them.
-            lblDraw.CreateGraphics().DrawLine(p, x, y, e.X, e.Y)
+            Using g As Graphics = lblDraw.CreateGraphics()
+                g.DrawLine(p, x, y, e.X, e.Y)
+            End Using
             ' Carrying the end point forward makes each move draw on from the last segment.
             x = e.X : y = e.Y
         End If
@@ -52,7 +54,9 @@ Public Class frmChapter1
     End Sub
 
     Private Sub btnDClear_ClickEvent(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        lblDraw.CreateGraphics().Clear(lblDraw.BackColor)
+        Using g As Graphics = lblDraw.CreateGraphics()
+            g.Clear(lblDraw.BackColor)
+        End Using
     End Sub
 
     Private Sub btnColor_ClickEvent(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -115,6 +119,7 @@ Public Class frmChapter1
             cboLesson.Items.Add(CType(rstSub.Fields.Item("les_num").Value, Integer))
             rstSub.MoveNext()
         End While
+        rstSub.Close()
 
         ' This fires cboLesson_SelectedIndexChanged, which opens rst and shows the first
         ' sub-lesson. It must run after cnn is opened.
@@ -128,6 +133,10 @@ Public Class frmChapter1
             .Items.Add(10)
         End With
 
+    End Sub
+    Private Sub frmLesson_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Closed
+        ' Closing the connection also closes the recordsets still open on it.
+        cnn.Close()
     End Sub
 
     Sub valueTobox()
@@ -171,7 +180,9 @@ Public Class frmChapter1
     End Sub
 
     Private Sub cmdClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClear.Click
-        lblDraw.CreateGraphics().Clear(lblDraw.BackColor)
+        Using g As Graphics = lblDraw.CreateGraphics()
+            g.Clear(lblDraw.BackColor)
+        End Using
     End Sub
 
     Private Sub cmdVowel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdVowel.Click

@@ -44,10 +44,15 @@ Partial Public Class frmChapter2
             cboLesson.Items.Add(CInt(rsNum.Fields("les_num").Value))
             rsNum.MoveNext()
         End While
+        rsNum.Close()
 
         'Show a record for 1st Screen
         cboLesson.SelectedIndex = 0
 
+    End Sub
+    Private Sub frmChapter2_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Closed
+        ' Closing the connection also closes the recordsets still open on it.
+        cnn.Close()
     End Sub
     Private Sub cboLesson_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboLesson.SelectedIndexChanged
         ' A state of 1 means the recordset is open. It must be closed before queryLes reopens it.

@@ -29,7 +29,7 @@ Public Class frmChapter4
 #Region "API"
     'For play wav sound file
     Private Declare Function sndPlaySound Lib "winmm.dll" Alias "sndPlaySoundA" _
-    (ByVal lpszSoundName As String, ByVal uFlags As Long) As Long
+    (ByVal lpszSoundName As String, ByVal uFlags As Integer) As Integer
     Const SND_LOOP = &H8
     Const SND_ASYNC = &H1
     Private Sub playSound(ByVal filename As String)
@@ -40,16 +40,16 @@ Public Class frmChapter4
     'For Play mp3 file
     Private Declare Function mciSendString Lib "winmm.dll" Alias "mciSendStringA" _
    (ByVal lpstrCommand As String, ByVal lpstrReturnString As String, _
-    ByVal uReturnLength As Long, ByVal hwndCallback As Long) As Long
+    ByVal uReturnLength As Integer, ByVal hwndCallback As IntPtr) As Integer
     Private Sub pSound(ByVal filename As String)
         Dim i As Long
 
-        i = mciSendString("PLAY " & filename, 0, 0, 0)
+        i = mciSendString("PLAY """ & filename & """", 0, 0, 0)
     End Sub
     Private Sub stopSound(ByVal filename As String)
         Dim i As Long
 
-        i = mciSendString("STOP " & filename, 0, 0, 0)
+        i = mciSendString("STOP """ & filename & """", 0, 0, 0)
     End Sub
 #End Region
     Private Sub frmChapter4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -73,6 +73,7 @@ Public Class frmChapter4
             cboLesson.Items.Add(CInt(rsChapter.Fields("les_num").Value))
             rsChapter.MoveNext()
         End While
+        rsChapter.Close()
         ' Setting the index raises SelectedIndexChanged, which loads the first lesson. The list is
         ' sorted, so this is the lowest lesson number.
         cboLesson.SelectedIndex = 0
@@ -96,6 +97,7 @@ Public Class frmChapter4
         rs.Open(strAll, cnn, CursorTypeEnum.adOpenStatic, LockTypeEnum.adLockOptimistic)
         ' Counts tblTest rows, so this is the number of questions, not the number of answer rows.
         num_quest = rs.Fields("allQ").Value
+        rs.Close()
     End Sub
     Private Sub cboLesson_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboLesson.SelectedIndexChanged
         ' Both recordsets are closed first because an open recordset cannot be opened again with a
@@ -105,6 +107,8 @@ Public Class frmChapter4
         Call queryLes()
         rst.MoveFirst()
         Call valueTobox()
+        ' A new lesson starts its exercise afresh.
+        txtScore.Text = 0 : test_score = 0 : num_did = 0 : checkNum = 0 : getAllAns = ""
         Call queryLes_test()
         rst_t.MoveFirst()
         Call getTest_in2box()
@@ -206,18 +210,22 @@ Public Class frmChapter4
         Call getTest_in2box()
     End Sub
     Private Sub cmdReload_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdReload.Click
-        ' Clears the score and counters and restarts from the first question; getAllAns is left as
-        ' it is.
+        ' Clears the score, counters and answer list and restarts from the first question.
         txtScore.Text = 0
         test_score = 0
         num_did = 0
         checkNum = 0
+        getAllAns = ""
         rst_t.MoveFirst()
         Call rdoRelease(False)
         Call getTest_in2box()
     End Sub
     Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClose.Click
         Me.Close()
+    End Sub
+    Private Sub frmChapter4_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Closed
+        ' Closing the connection also closes the recordsets still open on it.
+        cnn.Close()
     End Sub
     Private Sub cmdDictionary_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDictionary.Click
         Dim frmNewDic As New frmDictionary
@@ -234,7 +242,7 @@ Public Class frmChapter4
         Dim frmResult As New frmTestResult
         frmResult.lblScore.Text = txtScore.Text
         frmResult.lblAns.Text = num_did & "/" & num_quest & " correct answer."
-        If num_did > 0 Then
+        If checkNum > 0 Then
             frmResult.txtResult.Text = getAllAns
             Dim leftD As Integer
             ' Questions not answered yet. For example, 10 questions with 7 answered leaves 3.

@@ -2,19 +2,19 @@ Imports System.Runtime.InteropServices
 Public Class frmChapter5
     Dim app As Windows.Forms.Application
     '*************
-    'This code will need to slow down because i have open too many Recordset all function this code call to open recordset
-    'and i don't close them so when the program run only one chapter, it will have more than 5 or 6 connections open
+    'The lesson recordsets stay open while their lesson is shown; the others are closed once read,
+    'and the connection closes with the form
     '*************
     'Declare system to complie and config file and use program file
     Private Declare Function sndPlaySound Lib "winmm.dll" Alias "sndPlaySoundA" _
-    (ByVal lpszSoundName As String, ByVal uFlags As Long) As Long
+    (ByVal lpszSoundName As String, ByVal uFlags As Integer) As Integer
 
     Private Declare Function mciSendString Lib "winmm.dll" _
     Alias "mciSendStringA" _
     (ByVal lpstrCommand As String, _
     ByVal lpstrReturnString As String, _
-    ByVal uReturnLength As Long, _
-    ByVal hwndCallback As Long) As Long
+    ByVal uReturnLength As Integer, _
+    ByVal hwndCallback As IntPtr) As Integer
 
     Const SND_LOOP = 8
     Const SND_ASYNC = 1
@@ -41,7 +41,7 @@ Public Class frmChapter5
         Dim intret As Long
         Dim intCommand As String
         Dim intReturnString As String
-        intCommand = "PLAY " & filename
+        intCommand = "PLAY """ & filename & """"
         intReturnString = CStr(0)
         intret = mciSendString(intCommand, intReturnString, 0, 0)
     End Sub
@@ -49,12 +49,16 @@ Public Class frmChapter5
         Dim intret As Long
         Dim intCommand As String
         Dim intReturnString As String
-        intCommand = "STOP " & filename
+        intCommand = "STOP """ & filename & """"
         intReturnString = CStr(0)
         intret = mciSendString(intCommand, intReturnString, 0, 0)
     End Sub
     Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClose.Click
         Me.Close()
+    End Sub
+    Private Sub frmChapter5_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Closed
+        ' Closing the connection also closes the recordsets still open on it.
+        cnn.Close()
     End Sub
 
     Private Sub frmChapter5_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -78,6 +82,7 @@ Public Class frmChapter5
             cboLesson.Items.Add(CInt(rst_c.Fields("les_num").Value))
             rst_c.MoveNext()
         End While
+        rst_c.Close()
         ' Setting the index raises SelectedIndexChanged, which loads the first lesson. It must
         ' come after the items are added. The combo is sorted, so index 0 is the first item in
         ' sorted order.
@@ -112,6 +117,7 @@ Public Class frmChapter5
         lblLes_hide.Text = CStr(rst.Fields("les_title").Value)
         txtLesTitle.Text = ""
         txtLesTitle.Text = lblLes_hide.Text
+        If picLes.Image IsNot Nothing Then picLes.Image.Dispose()
         picLes.Image = Image.FromFile(Windows.Forms.Application.StartupPath & "/images/conversation/" & CStr(rst.Fields("getLink").Value))
         getIntro = CStr(rst.Fields("article").Value)
         txtVocabulary.Text = rst.Fields("vocabulary").Value
@@ -124,11 +130,13 @@ Public Class frmChapter5
     ''' </summary>
     Public Sub conInBox()
         If Not rst.EOF Then
+            If pic_con1.Image IsNot Nothing Then pic_con1.Image.Dispose()
             pic_con1.Image = Image.FromFile(Windows.Forms.Application.StartupPath & "/images/conversation/" & CStr(rst.Fields("filename").Value))
             txtCon1.Text = CStr(rst.Fields("desc").Value)
             sound1 = Application.StartupPath & "\conversation\" & CStr(rst.Fields("getSound").Value) & ".mp3"
             rst.MoveNext()
             If Not rst.EOF Then
+                If pic_con2.Image IsNot Nothing Then pic_con2.Image.Dispose()
                 pic_con2.Image = Image.FromFile(Windows.Forms.Application.StartupPath & "/images/conversation/" & CStr(rst.Fields("filename").Value))
                 txtCon2.Text = CStr(rst.Fields("desc").Value)
                 sound2 = Application.StartupPath & "\conversation\" & CStr(rst.Fields("getSound").Value) & ".mp3"
@@ -147,6 +155,7 @@ Public Class frmChapter5
         If rst_q.State = 1 Then : rst_q.Close() : End If
         rst_q.Open(sQuest, cnn, ADODB.CursorTypeEnum.adOpenStatic, ADODB.LockTypeEnum.adLockOptimistic)
         num_quest = rst_q.Fields("allQ").Value
+        rst_q.Close()
     End Sub
     ''' <summary>
     ''' Each question fills three boxes from three rows in a row, so the query must order each
@@ -272,6 +281,8 @@ Public Class frmChapter5
         If intMsg = MsgBoxResult.No Then
             Exit Sub
         End If
+        ' Empties a half-filled answer, as Next does.
+        txtAnswer_Click(sender, e)
         rst_t.MoveFirst()
         getTest_in2box()
         If getScore > 10 Then

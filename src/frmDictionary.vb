@@ -65,24 +65,27 @@ Public Class frmDictionary
 
         ' Opened per selection and closed again below, since Load leaves it closed.
         cnn.Open()
+        Try
 
-        Dim cmd As New OleDb.OleDbCommand("Select * From tblDictionary ", cnn)
+            Dim cmd As New OleDb.OleDbCommand("Select * From tblDictionary ", cnn)
 
-        lblMeaning.Text = ""
+            lblMeaning.Text = ""
 
-        Dim dr As OleDb.OleDbDataReader = cmd.ExecuteReader
-        ' Every row is scanned; with duplicate words the last row read wins, and with no match the
-        ' meaning stays empty.
-        While dr.Read
-            If dr.GetString(1) = lstWord.Items(lstWord.SelectedIndex) Then
+            Dim dr As OleDb.OleDbDataReader = cmd.ExecuteReader
+            ' Every row is scanned; with duplicate words the last row read wins, and with no match
+            ' the meaning stays empty.
+            While dr.Read
+                If dr.GetString(1) = lstWord.Items(lstWord.SelectedIndex) Then
 
-                lblMeaning.Text = dr.GetString(2)
+                    lblMeaning.Text = dr.GetString(2)
 
-            End If
-        End While
-        lstWord.TopIndex = lstWord.SelectedIndex
+                End If
+            End While
+            lstWord.TopIndex = lstWord.SelectedIndex
 
-        cnn.Close()
+        Finally
+            cnn.Close()
+        End Try
 
 
     End Sub
@@ -175,6 +178,7 @@ Public Class frmDictionary
         e.Graphics.MeasureString(Mid(strContent, intCurrentChar + 1), font, New SizeF(w, h), fmt, intCharsFitted, intLinesFilled)
 
         e.Graphics.DrawString(Mid(strContent, intCurrentChar + 1), font, Brushes.Black, rectPrintingArea, fmt)
+        font.Dispose() : fmt.Dispose()
         intCurrentChar += intCharsFitted
         If intCurrentChar < strContent.Length Then
             e.HasMorePages = True

@@ -13,7 +13,9 @@ Public Class frmDragDrop
     Private Const CTL As Integer = 8
     Private Sub frmDragDrop_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' PictureBox hides AllowDrop from the designer, so it is set here; without it the
-        ' DragEnter and DragDrop handlers of both boxes never run.
+        ' DragEnter and DragDrop handlers of both boxes never run. The form takes drops on its
+        ' background too.
+        Me.AllowDrop = True
         Me.PictureBox1.AllowDrop = True
         Me.PictureBox2.AllowDrop = True
         PictureBox1.Image = Image.FromFile(Application.StartupPath + "\images\3.jpg")
@@ -48,9 +50,11 @@ Public Class frmDragDrop
     End Sub
 
     Private Sub frmDragDrop_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
-        ' Pressing on the form itself also drags PictureBox1's picture, here allowing Move as well
-        ' as Copy.
-        Me.PictureBox1.DoDragDrop(PictureBox1.Image, DragDropEffects.Copy Or DragDropEffects.Move)
+        ' Pressing on the form itself also drags PictureBox1's picture, when it holds one, here
+        ' allowing Move as well as Copy.
+        If PictureBox1.Image IsNot Nothing Then
+            Me.PictureBox1.DoDragDrop(PictureBox1.Image, DragDropEffects.Copy Or DragDropEffects.Move)
+        End If
 
     End Sub
 
@@ -68,7 +72,7 @@ Public Class frmDragDrop
         PictureBox1.Image = Nothing
     End Sub
 
-    Private Sub PictureBox2_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles PictureBox2.DragEnter
+    Private Sub PictureBox2_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles PictureBox2.DragEnter, MyBase.DragEnter
         If e.Data.GetDataPresent(DataFormats.Bitmap) Then
             e.Effect = DragDropEffects.Copy
         Else
@@ -86,7 +90,7 @@ Public Class frmDragDrop
         Catch
             MessageBox.Show("It looks like the dog ate my picture... Try again :-)", "Hmmmnnnn...", MessageBoxButtons.OK, MessageBoxIcon.Error)
             'Open the jpg file containing the picture
-            PictureBox2.Image = Image.FromFile("me.jpg")
+            PictureBox2.Image = Image.FromFile(Application.StartupPath + "\images\3.jpg")
         End Try
     End Sub
 End Class

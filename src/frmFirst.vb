@@ -21,14 +21,14 @@ Public Class frmFirst
     Private mn As Integer
     Private walk As Integer
     Private Declare Function sndPlaySound Lib "winmm.dll" Alias "sndPlaySoundA" _
-    (ByVal lpszSoundName As String, ByVal uFlags As Long) As Long
+    (ByVal lpszSoundName As String, ByVal uFlags As Integer) As Integer
     Private Const SND_LOOP = &H8
     Private Const SND_ASYNC = &H1
 
     Private Declare Function mciSendString Lib "winmm.dll" Alias _
     "mciSendStringA" (ByVal lpstrCommand As String, _
-    ByVal lpstrReturnString As String, ByVal uReturnLength As Long, _
-    ByVal hwndCallback As Long) As Long
+    ByVal lpstrReturnString As String, ByVal uReturnLength As Integer, _
+    ByVal hwndCallback As IntPtr) As Integer
 
     Private Sub playSound(ByVal filename As String)
         Dim flags As Long
@@ -42,7 +42,7 @@ Public Class frmFirst
         Dim ret As Long
 
         audioClip = Application.StartupPath + "\flash\reankhmer_start_1.mp3"
-        aliascmd = "PLAY " + audioClip
+        aliascmd = "PLAY """ + audioClip + """"
         retstr = 0
         ' Without the wait flag MCI plays in the background, so loading goes on while the intro
         ' sounds.

@@ -29,7 +29,9 @@ Public Class frmFreeDrawing
     End Sub
 
     Private Sub cmdClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClear.Click
-        lblDraw.CreateGraphics.Clear(lblDraw.BackColor)
+        Using g As Graphics = lblDraw.CreateGraphics
+            g.Clear(lblDraw.BackColor)
+        End Using
     End Sub
 
 
@@ -59,7 +61,9 @@ Public Class frmFreeDrawing
             ' Each move draws one segment from the last point to the cursor, then moves the start
             ' point on so the segments join. Strokes are stored nowhere, so any repaint of the
             ' label wipes them.
-            lblDraw.CreateGraphics.DrawLine(p, x, y, e.X, e.Y)
+            Using g As Graphics = lblDraw.CreateGraphics
+                g.DrawLine(p, x, y, e.X, e.Y)
+            End Using
             x = e.X
             y = e.Y
         End If

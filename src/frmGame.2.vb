@@ -444,7 +444,8 @@ EstabID2:
     End Sub
 
     Private Sub cmdExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdExit.Click
-        Dim frUser As New frmUserGame
+        ' The user form that started this game hid itself, and is closed with it.
+        Dim frUser As frmUserGame = Application.OpenForms.OfType(Of frmUserGame)().First(Function(f) Not f.Visible)
         Me.Close()
         frUser.Close()
     End Sub

@@ -60,6 +60,7 @@ Public Class frmGrammar
         ' or the count of characters would not match what was drawn.
         e.Graphics.MeasureString(Mid(strContent, intPos + 1), fntPrint, New SizeF(intPrintAreaWidth, intPrintAreaHeight), fmt, numChars, numLines)
         e.Graphics.DrawString(Mid(strContent, intPos + 1), fntPrint, Brushes.Black, rectPrintingArea, fmt)
+        fntPrint.Dispose() : fmt.Dispose()
         ' Example: 5000 characters with 2100 fitting per page gives intPos values of 2100, 4200
         ' and 5000, so three pages are printed.
         intPos += numChars

@@ -52,7 +52,9 @@ Public Class frmInstallUnicodeHelp
                 desc = "Now you should see a new button in the lower right corner of your screen saying either, (EN) or (CA). When you want to type in English, make sure (EN) is showing, and when you want to type in Khmer Unicode, make sure the (CA) is showing. To switch between the two langauges, you can click on the button and select (like the picture above shows), or you can press the (Alt) key and the (shift) key which is on the right hand side of your keyboard (if you press the shift key that is on the left hand side of your keyboard it will not switch)" & vbNewLine & vbNewLine & _
                        "(Ref: www.sbbic.org; For: ReanKhmer Software by: info@learning.example)"
         End Select
-        ' Throws if the picture is missing, and keeps the file open while the image is in use.
+        ' Throws if the picture is missing, and keeps the file open while the image is in use, so
+        ' the last step's image is released first.
+        If picUnicode.Image IsNot Nothing Then picUnicode.Image.Dispose()
         picUnicode.Image = Image.FromFile(picPath)
         txtDesc.Text = desc
     End Sub

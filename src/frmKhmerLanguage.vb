@@ -122,6 +122,7 @@ Public Class frmKhmerLanguage
         ' the same font, area size and format as MeasureString, so it draws exactly the
         ' charactersFitted characters that were counted.
         e.Graphics.DrawString(Mid(prFullText, printPos + 1), prFont, Brushes.Black, rectPrint, strFmt) 'prints as many lines as possible
+        prFont.Dispose() : strFmt.Dispose()
         printPos += charactersFitted
 
         'detecting whether there are more lines that did not fit into first page that need to be printed

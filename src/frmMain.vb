@@ -20,7 +20,7 @@ Partial Public Class frmMain
     ''' <summary>
     ''' The ANSI entry point of winmm.dll is used, so the file name is passed as an ANSI string.
     ''' </summary>
-    Private Declare Function sndPlaySound Lib "winmm.dll" Alias "sndPlaySoundA" (ByVal lpszSoundName As String, ByVal uFlags As Long) As Long
+    Private Declare Function sndPlaySound Lib "winmm.dll" Alias "sndPlaySoundA" (ByVal lpszSoundName As String, ByVal uFlags As Integer) As Integer
     'declares the Api function to be used later
 
     Private Const SND_LOOP = &H8 ' play repeatedly

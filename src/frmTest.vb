@@ -22,6 +22,10 @@ Public Class frmTest
     Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClose.Click
         Me.Close()
     End Sub
+    Private Sub frmTest_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Closed
+        ' Closing the connection also closes the recordsets still open on it.
+        cnn.Close()
+    End Sub
 
     Private Sub frmTest_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' 33 entries, indexes 0 to 32, one per consonant box.
@@ -1151,7 +1155,7 @@ Public Class frmTest
         ' The first slot alone decides which group is being checked. Slots 2 to 5 add to the total
         ' only when their Tag equals pic1's. A tile from another group in a later slot adds
         ' nothing, so the total falls short of the full multiple: group 2 with one wrong tile
-        ' gives 2 × 4 = 8, which is not a multiple of 5.
+        ' gives 2 × 4 = 8, short of 5 × 2.
         If pic1.Tag = 7 Then
             total = total + 7
             If pic2.Tag = 7 Then total = total + 7
@@ -1244,57 +1248,57 @@ Public Class frmTest
 
         End If
 
-        ' And binds tighter than Or, so this reads (total <> 0 And total Mod 5 = 0) Or total = 21.
-        ' Groups 1 to 6 have five consonants, so five matching tiles give 5 times the group
-        ' number; group 4, for example, gives 20. Group 7 has three consonants, so three matching
-        ' tiles give 3 × 7 = 21. An empty first slot has Tag 0, leaves total at 0 and goes to the
-        ' Wrong branch.
-        If total <> 0 And total Mod 5 = 0 Or total = 21 Then
+        ' And binds tighter than Or, so this reads (total <> 0 And pic1.Tag < 7 And total = 5 ×
+        ' pic1.Tag) Or total = 21. Groups 1 to 6 have five consonants, so five matching tiles give
+        ' 5 times the group number; group 4, for example, gives 20. Group 7 has three consonants,
+        ' so three matching tiles give 3 × 7 = 21. Fewer tiles of a group, such as two of group 5
+        ' (10), fall short. An empty first slot has Tag 0, leaves total at 0 and goes to the Wrong
+        ' branch.
+        If total <> 0 And pic1.Tag < 7 And total = 5 * pic1.Tag Or total = 21 Then
 
             MsgBox("You are right! you can see the group in Result part.", MsgBoxStyle.Information, "Right group")
 
             ' The case values follow the totals above: 5 × N for groups 1 to 6 and 21 for group 7.
-            ' Each case writes its group's range into its own result box.
+            ' Each case writes its group's range into its own result box. Score is added only
+            ' while that box is still empty, so checking the same group again adds nothing.
             Select Case total
 
                 Case 5
+                    ' grpN is 1 only when pic1 came from group N.
+                    If grp1 = 1 And txt1.Text = "" Then
+                        score = score + total
+                    End If
                     txt1.Text = "Group 1: " & "ក" & " to " & "ង"
-                    ' Totals from different groups can reach the same case; a lone group-5 tile in
-                    ' pic1 also gives 5. Score is added only when grpN is 1, which happens only
-                    ' when pic1 came from group N.
-                    If grp1 = 1 Then
-                        score = score + total
-                    End If
                 Case 10
+                    If grp2 = 1 And txt2.Text = "" Then
+                        score = score + total
+                    End If
                     txt2.Text = "Group 2: " & "ច" & " to " & "ញ"
-                    If grp2 = 1 Then
-                        score = score + total
-                    End If
                 Case 15
+                    If grp3 = 1 And txt3.Text = "" Then
+                        score = score + total
+                    End If
                     txt3.Text = "Group 3: " & "ដ" & " to " & "ណ"
-                    If grp3 = 1 Then
-                        score = score + total
-                    End If
                 Case 20
+                    If grp4 = 1 And txt4.Text = "" Then
+                        score = score + total
+                    End If
                     txt4.Text = "Group 4: " & "ត" & " to " & "ន"
-                    If grp4 = 1 Then
-                        score = score + total
-                    End If
                 Case 25
+                    If grp5 = 1 And txt5.Text = "" Then
+                        score = score + total
+                    End If
                     txt5.Text = "Group 5: " & "ប" & " to " & "ម"
-                    If grp5 = 1 Then
-                        score = score + total
-                    End If
                 Case 30
+                    If grp6 = 1 And txt6.Text = "" Then
+                        score = score + total
+                    End If
                     txt6.Text = "Group 6: " & "យ" & " to " & "ស"
-                    If grp6 = 1 Then
-                        score = score + total
-                    End If
                 Case 21
-                    txt7.Text = "Group 7: " & "ហ" & " to " & "អ"
-                    If grp7 = 1 Then
+                    If grp7 = 1 And txt7.Text = "" Then
                         score = score + total
                     End If
+                    txt7.Text = "Group 7: " & "ហ" & " to " & "អ"
             End Select
         Else
 
@@ -1341,10 +1345,15 @@ Public Class frmTest
     ''' <summary>
     ''' The toggle keys on the button caption, so the caption must read exactly "&amp;Start" or
     ''' "&amp;Stop". Stopping does not reset mn, so a later Start carries on from the remaining
-    ''' seconds.
+    ''' seconds. A round that has ended has set mn back to 300, so Start then clears its groups and
+    ''' score.
     ''' </summary>
     Private Sub cmdStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdStart.Click
         If cmdStart.Text = "&Start" Then
+            If mn = 300 Then
+                score = 0
+                txt1.Text = "" : txt2.Text = "" : txt3.Text = "" : txt4.Text = "" : txt5.Text = "" : txt6.Text = "" : txt7.Text = ""
+            End If
             Timer1.Start()
             cmdStart.Text = "&Stop"
             GroupBox1.Enabled = True

@@ -49,7 +49,7 @@ Public Class frmUserGame
             Frm.MdiParent = Me.MdiParent
             Frm.Show()
         Else
-            MsgBox("Please provide us our name", MsgBoxStyle.OKOnly + MsgBoxStyle.Exclamation + MsgBoxStyle.Information, "Need Name")
+            MsgBox("Please provide us our name", MsgBoxStyle.OKOnly + MsgBoxStyle.Exclamation, "Need Name")
         End If
 
     End Sub

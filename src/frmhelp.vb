@@ -212,6 +212,7 @@ Public Class frmHelp
         ' intCharsFitted counts only whole lines.
         e.Graphics.MeasureString(Mid(strTxt, intCurrentChar + 1), prnFont, New SizeF(lngWidth, lngHeight), sf, intCharsFitted, intLinesFilled)
         e.Graphics.DrawString(Mid(strTxt, intCurrentChar + 1), prnFont, Brushes.Black, rctPage, sf)
+        prnFont.Dispose() : sf.Dispose()
         intCurrentChar = intCurrentChar + intCharsFitted
         If intCurrentChar < strTxt.Length Then
             e.HasMorePages = True

@@ -20,6 +20,10 @@ Namespace Global.ADODB
             Database = Jet.Connect(ConnectionString)
             Database.Open()
         End Sub
+
+        Public Sub Close()
+            Database.Close()
+        End Sub
     End Class
 
     Public Class Field

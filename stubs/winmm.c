@@ -1,14 +1,15 @@
 /* Stand-in for Windows' winmm.dll (the sound device): each request is written to stderr and
-   reported as done. Visual Basic's Long is 64-bit, hence long long. */
+   reported as done. The parameters keep Windows' types: UINT, and a window handle for the
+   callback. */
 #include <stdio.h>
 
-long long sndPlaySoundA(const char *sound, long long flags)
+int sndPlaySoundA(const char *sound, unsigned int flags)
 {
-    fprintf(stderr, "winmm: sndPlaySoundA %s %lld\n", sound, flags);
+    fprintf(stderr, "winmm: sndPlaySoundA %s %u\n", sound, flags);
     return 1;
 }
 
-long long mciSendStringA(const char *command, char *returnString, long long returnLength, long long callback)
+unsigned int mciSendStringA(const char *command, char *returnString, unsigned int returnLength, void *callback)
 {
     fprintf(stderr, "winmm: mciSendStringA %s\n", command);
     return 0;

@@ -105,6 +105,16 @@ Public Class ChapterTests
         result = Opened(Of frmTestResult)(Sub() ch.cmdResult.PerformClick())
         Assert.Equal("You must do the test by choosing a choice!", result.txtResult.Text)
         result.Close()
+
+        ' Another lesson starts its exercise afresh.
+        ch.rdoAns1.Checked = True
+        ch.cmdNext.PerformClick()
+        ch.cboLesson.SelectedIndex = 1
+        Assert.Equal("0", ch.txtScore.Text)
+        Assert.Equal("ផ្សារនៅឯណា? - Where is the market?", ch.txtQuest.Text)
+        result = Opened(Of frmTestResult)(Sub() ch.cmdResult.PerformClick())
+        Assert.Equal("0/2 correct answer.", result.lblAns.Text)
+        result.Close()
         ch.cmdClose.PerformClick()
     End Sub
 

@@ -39,6 +39,9 @@ Public Module Forms
         Return Application.OpenForms.OfType(Of T)().Last()
     End Function
 
+    ''' <summary>The icon of the last message box that Answer answered (Nothing when it had none).</summary>
+    Public ShownIcon As Icon
+
     ''' <summary>
     ''' Runs an action that shows a message box, answers it with the given button once it shows and
     ''' gives back its text (Nothing when none showed).
@@ -47,10 +50,11 @@ Public Module Forms
         Dim text As String = Nothing
         Dim timer As New Timer With {.Interval = 20}
         AddHandler timer.Tick, Sub()
-                                   Dim box = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType().Name = "MessageBoxForm")
+                                   Dim box = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType().Name = "MessageBoxForm" AndAlso f.DialogResult = DialogResult.None)
                                    If box IsNot Nothing Then
                                        timer.Stop()
                                        text = CStr(box.GetType().GetField("msgbox_text", Hidden).GetValue(box))
+                                       ShownIcon = box.GetType().GetField("icon_image", Hidden).GetValue(box)
                                        box.DialogResult = result
                                    End If
                                End Sub

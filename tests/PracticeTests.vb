@@ -34,6 +34,7 @@ Public Class PracticeTests
         Dim user = Opened(Of frmUserGame)(Sub() Main.mnuPractiseGame.PerformClick())
         user.txtUserName.Text = ""
         Assert.Equal("Please provide us our name", Answer(DialogResult.OK, Sub() user.cmdPlay.PerformClick()))
+        Assert.NotNull(ShownIcon)
         Assert.True(user.Visible)
         user.Close()
 
@@ -86,8 +87,10 @@ Public Class PracticeTests
         Dim support = Opened(Of frmSupport)(Sub() game.cmdSupports.PerformClick())
         Assert.Same(Main, support.MdiParent)
         support.Close()
+        Dim player = Application.OpenForms.OfType(Of frmUserGame).Single(Function(f) Not f.Visible)
         game.cmdExit.PerformClick()
         Assert.False(Application.OpenForms.OfType(Of frmGame).Contains(game))
+        Assert.False(Application.OpenForms.OfType(Of frmUserGame).Contains(player))
     End Sub
 
     <Fact>
@@ -105,7 +108,7 @@ Public Class PracticeTests
             Assert.Contains("Your score: " & bound.Total & vbTab & bound.Rating & vbNewLine, result.txtResult.Text)
             result.Close()
         Next
-        game.Close()
+        game.cmdExit.PerformClick()
     End Sub
 
     Private Function Tiles(ByVal test As frmTest, ByVal group As Integer) As PictureBox()
@@ -140,8 +143,14 @@ Public Class PracticeTests
         Assert.Same(Tiles(test, 4)(4).Image, test.pic5.Image)
         Assert.StartsWith("You are right!", Answer(DialogResult.OK, Sub() test.cmdCheck.PerformClick()))
         Assert.Equal("Group 4: ត to ន", test.txt4.Text)
+        ' Checking the same group again scores nothing more.
+        Assert.StartsWith("You are right!", Answer(DialogResult.OK, Sub() test.cmdCheck.PerformClick()))
 
         Drop(test, Tiles(test, 2).Take(4).Concat(Tiles(test, 3).Take(1)).ToArray())
+        Assert.Equal("Wrong! Please try again!", Answer(DialogResult.OK, Sub() test.cmdCheck.PerformClick()))
+        Assert.Equal("", test.txt2.Text)
+        ' Two tiles of group 5 are not a group.
+        Drop(test, Tiles(test, 5).Take(2).ToArray())
         Assert.Equal("Wrong! Please try again!", Answer(DialogResult.OK, Sub() test.cmdCheck.PerformClick()))
         Assert.Equal("", test.txt2.Text)
 
@@ -152,9 +161,19 @@ Public Class PracticeTests
         test.cmdClear.PerformClick()
         Assert.Null(test.pic1.Image)
         Assert.Equal("Wrong! Please try again!", Answer(DialogResult.OK, Sub() test.cmdCheck.PerformClick()))
-        Assert.StartsWith("Failed! Try and don't be shy", Answer(DialogResult.OK, Sub() test.cmdStart.PerformClick()))
-        Assert.EndsWith("Your score is 41", test.getMention(41))
+        Dim stopped = Answer(DialogResult.OK, Sub() test.cmdStart.PerformClick())
+        Assert.StartsWith("Failed! Try and don't be shy", stopped)
+        Assert.EndsWith("Your score is 41", stopped)
         Assert.False(test.GroupBox1.Enabled)
+
+        ' Stop carries on; the round ends when the time is up (a result, then a grade), and the
+        ' next Start begins a new one.
+        test.cmdStart.PerformClick()
+        Answer(DialogResult.OK, Sub() Answer(DialogResult.OK, Sub() Tick(test.Timer1, 299)))
+        Assert.False(test.GroupBox1.Enabled)
+        test.cmdStart.PerformClick()
+        Assert.Equal("", test.txt4.Text)
+        Assert.EndsWith("Your score is 0", Answer(DialogResult.OK, Sub() test.cmdStart.PerformClick()))
         test.Close()
     End Sub
 
