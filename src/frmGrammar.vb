@@ -85,22 +85,22 @@ Public Class frmGrammar
                 txtGrammar.Text = "ល្បះ is a group of words which have enough meanings and are ended by mark: (។), (?) or (!)." & vbCrLf & vbCrLf & _
                     "Ex: កូនចូលរៀននៅម៉ោង ១២ និង ៣០ នាទី។" & vbCrLf & "តើកូនទៅរៀនម៉ោងប៉ុន្មាន?" & vbCrLf & "ជិតដល់ម៉ោងហើយ! ប្រយ័ត្នទៅសាលាមិនទាន់ពេលណា៎!" & vbCrLf & vbCrLf & _
                     "ល្បះ has 4 kinds:" & vbCrLf & "ល្បះបញ្ជាក់ (Certified sentence): is a sentence for showing and is ended by a mark (។)." & vbCrLf & _
-                    Chr(9) & "Ex: សៅមានពោត និងចេកទុំ។ " & vbCrLf & "ល្បះសំនួរ (Interrogative sentence): is a sentence for asking and is ended by a mark (?)." & vbCrLf & _
-                    Chr(9) & "Ex: តើអ្នកណាធ្វើចំនីសំរាប់ឯង?" & vbCrLf & "ល្បះឧទាន (Exclamation sentence): is a sentence for showing excited expression and are ended by a mark (!)." & vbCrLf & _
-                    Chr(9) & "Ex: អៃយ៉ា! អ្នកទាំងអស់គ្នាឆ្លាតណាស់!" & vbCrLf & _
+                    vbTab & "Ex: សៅមានពោត និងចេកទុំ។ " & vbCrLf & "ល្បះសំនួរ (Interrogative sentence): is a sentence for asking and is ended by a mark (?)." & vbCrLf & _
+                    vbTab & "Ex: តើអ្នកណាធ្វើចំនីសំរាប់ឯង?" & vbCrLf & "ល្បះឧទាន (Exclamation sentence): is a sentence for showing excited expression and are ended by a mark (!)." & vbCrLf & _
+                    vbTab & "Ex: អៃយ៉ា! អ្នកទាំងអស់គ្នាឆ្លាតណាស់!" & vbCrLf & _
                     "ល្បះបញ្ជា (Imperative sentence): is a sentence to order or suggest someone to do something and is ended by a mark (។)." & vbCrLf & _
-                    Chr(9) & "Ex: កុំដើររហេតរហូតនៅពេលកំពុងរៀន។"
+                    vbTab & "Ex: កុំដើររហេតរហូតនៅពេលកំពុងរៀន។"
             Case 1
                 txtGrammar.Text = "A sentence has 2 parts of a group of words." & vbCrLf & "កន្សោមប្រធាន  tell about people (animals, objects) are mentioned in a sentence." & _
-                    vbCrLf & vbCrLf & "Ex: ផ្ទះយើងស្អាតណាស់។" & Chr(9) & "Word: ផ្ទះយើង ជាកន្សោមប្រធាន។" & vbCrLf & vbCrLf & _
+                    vbCrLf & vbCrLf & "Ex: ផ្ទះយើងស្អាតណាស់។" & vbTab & "Word: ផ្ទះយើង ជាកន្សោមប្រធាន។" & vbCrLf & vbCrLf & _
                     "កន្សោមកិរិយា tell about action or state of predicate subjects and predicate verbs are started by verbs." & vbCrLf & _
-                    "Ex: អាវនេះថ្មីជានិច្ច។" & Chr(9) & "Word: ថ្មីជានិច្ច ជាកន្សោមកិរិយា។"
+                    "Ex: អាវនេះថ្មីជានិច្ច។" & vbTab & "Word: ថ្មីជានិច្ច ជាកន្សោមកិរិយា។"
             Case 2
                 txtGrammar.Text = "នាម is a word identifying people, animal, plant, object, time and place." & vbCrLf & _
-                    "Ex: ធីតាស្រលាញ់ឆ្កែ។" & Chr(9) & "Words: ធីតា and ឆ្កែ ជានាម។"
+                    "Ex: ធីតាស្រលាញ់ឆ្កែ។" & vbTab & "Words: ធីតា and ឆ្កែ ជានាម។"
             Case 3
                 txtGrammar.Text = "កិរិយាស័ព្ទ is a word showing about physical and mental actions and movement of  objects or nature." & vbCrLf & _
-                    "Ex: សំស្រលាញ់សៅ។" & Chr(9) & "Word: ស្រលាញ់ ជាកិរិយាស័ព្ទ។"
+                    "Ex: សំស្រលាញ់សៅ។" & vbTab & "Word: ស្រលាញ់ ជាកិរិយាស័ព្ទ។"
             Case 4
                 txtGrammar.Text = "គុណនាម is a word identifying a state of noun which is left of it." & vbCrLf & _
                     "Ex: តុលាជាក្មេងឆ្លាត។" & vbCrLf & "សៅមានរូបរាងអាក្រក់។" & vbCrLf & _
@@ -135,27 +135,27 @@ Public Class frmGrammar
                     "មកពីភ្នំពេញមែនទេ? moak bpee p’nOOm bpeun mairn dtay? ((You) come from Phnom Penh, don’t you?)" & vbCrLf & _
                     "៥០០រៀលមែនទេ? bprum roy ree-ul mairn dtay? (It’s 500 riels, isn’t it?)" & vbCrLf & vbCrLf & _
                     "Other useful question words are:" & vbCrLf & _
-                    "ay/a-way? (អី/អ្វី? What)" & vbCrLf & Chr(9) & _
-                    "លោកឈ្មោះអី? loak ch’moo-ah ay? (What is your name?)" & vbCrLf & Chr(9) & _
+                    "ay/a-way? (អី/អ្វី? What)" & vbCrLf & vbTab & _
+                    "លោកឈ្មោះអី? loak ch’moo-ah ay? (What is your name?)" & vbCrLf & vbTab & _
                     "លោកធ្វើការអី? loak t’wer gaa ay? (What (job) do you do?)" & vbCrLf & vbCrLf & _
-                    "bpon-maan? (ប៉ុន្មាន? How much/how many?)" & vbCrLf & Chr(9) & _
-                    "ថ្លៃប៉ុន្មាន? t’lai bpon-maan? (How much is the price?)" & vbCrLf & Chr(9) & _
+                    "bpon-maan? (ប៉ុន្មាន? How much/how many?)" & vbCrLf & vbTab & _
+                    "ថ្លៃប៉ុន្មាន? t’lai bpon-maan? (How much is the price?)" & vbCrLf & vbTab & _
                     "អាយុប៉ុន្មានឆ្នាំហើយ? aa-yOO bpon-maan ch’num hai-ee? (How old are you?)" & vbCrLf & vbCrLf & _
-                    "(ai) naa/(ee)-naa? (ឯណា? (at) where?)" & vbCrLf & Chr(9) & _
-                    "នៅឯណា? nou ai-naa? (Where is (it)?)" & vbCrLf & Chr(9) & _
+                    "(ai) naa/(ee)-naa? (ឯណា? (at) where?)" & vbCrLf & vbTab & _
+                    "នៅឯណា? nou ai-naa? (Where is (it)?)" & vbCrLf & vbTab & _
                     "រៀននៅឯណា? ree-un nou ai-naa? (Where do (you) study?)" & vbCrLf & vbCrLf & _
-                    "Notice that ai/ee is dropped in sentence like these:" & vbCrLf & Chr(9) & _
-                    "មកពីណា? moak bpee naa? (Where do (you) come from?)" & vbCrLf & Chr(9) & _
+                    "Notice that ai/ee is dropped in sentence like these:" & vbCrLf & vbTab & _
+                    "មកពីណា? moak bpee naa? (Where do (you) come from?)" & vbCrLf & vbTab & _
                     "លោកទៅណា? loak dtou naa? (Where are you going?)" & vbCrLf & vbCrLf & _
-                    "nay-uk naa? (នរណា? who?)" & vbCrLf & Chr(9) & _
-                    "អ្នកណាប្រាប់គាត់? nay-uk naa bprup goa-ut? (Who told him?)" & vbCrLf & Chr(9) & _
+                    "nay-uk naa? (នរណា? who?)" & vbCrLf & vbTab & _
+                    "អ្នកណាប្រាប់គាត់? nay-uk naa bprup goa-ut? (Who told him?)" & vbCrLf & vbTab & _
                     "យើងទៅជួបអ្នកណា? yerng dtou joo-up nay-uk naa? (Who are we going to meet?)" & vbCrLf & vbCrLf & _
-                    "maych baan jee-a/hait ay baan jee-a (ម៉េចបានជា/ហេតុអីបានជា…? Why?)" & vbCrLf & Chr(9) & _
-                    "ម៉េចបានជាលោកមិនទៅ? maych baan jee-a loak meun dtou? (Why aren’t you going?)" & vbCrLf & Chr(9) & _
+                    "maych baan jee-a/hait ay baan jee-a (ម៉េចបានជា/ហេតុអីបានជា…? Why?)" & vbCrLf & vbTab & _
+                    "ម៉េចបានជាលោកមិនទៅ? maych baan jee-a loak meun dtou? (Why aren’t you going?)" & vbCrLf & vbTab & _
                     "ហេតុអីបានជាលោកចេះភាសាខ្មែរ? hait ay baan jee-a loak jeh pee-a-saa k’mai? (Why can you speak Cambodian?)" & vbCrLf & vbCrLf & _
-                    "(bpee) ong-gul? ((ពី)អង្កាល់? When?)" & vbCrLf & Chr(9) & _
-                    "If a question refers to the future, use ong-ul? (អង្កាល់?), and if it refers to the past use bpee ong-gul? (ពីអង្កាល់?)" & vbCrLf & Chr(9) & _
-                    "លោកមកដល់ពីអង្កាល់? loak moak dol bpee ong-gul? (When did you arrive?)" & vbCrLf & Chr(9) & _
+                    "(bpee) ong-gul? ((ពី)អង្កាល់? When?)" & vbCrLf & vbTab & _
+                    "If a question refers to the future, use ong-ul? (អង្កាល់?), and if it refers to the past use bpee ong-gul? (ពីអង្កាល់?)" & vbCrLf & vbTab & _
+                    "លោកមកដល់ពីអង្កាល់? loak moak dol bpee ong-gul? (When did you arrive?)" & vbCrLf & vbTab & _
                     "យើងចេញអង្កាល់? yerng jeuñ ong-gul? (When are we leaving?)"
             Case 11
                 txtGrammar.Text = "The negative is formed by placing meun (មិន) in front of the adjective or main verb and, optionally, dtay (ទេ) at the end of the phrase or sentence:" & vbCrLf & _

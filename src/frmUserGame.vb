@@ -13,9 +13,9 @@ Public Class frmUserGame
 
     Private Sub cmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
         Dim response As Integer
-        ' Style 4 shows Yes and No buttons; only Yes, result 6, closes the form.
-        response = MsgBox("Are you sure you want to cancel the game?", 4, "Exit Game")
-        If response = 6 Then
+        ' Only Yes closes the form.
+        response = MsgBox("Are you sure you want to cancel the game?", MsgBoxStyle.YesNo, "Exit Game")
+        If response = MsgBoxResult.Yes Then
             Close()
         End If
     End Sub

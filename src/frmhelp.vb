@@ -122,7 +122,7 @@ Public Class frmHelp
         ' InStr position 12, which is index 11.
         lSearchStart = InStr(rtbHelp.SelectionStart + 2, rtbHelp.Text, strSearch)
         If lSearchStart = 0 Then
-            MsgBox("No more match!", 64, "Not found")
+            MsgBox("No more match!", MsgBoxStyle.Information, "Not found")
         Else
             ' Subtract 1 to turn the InStr position back into a 0-based index.
             rtbHelp.Select(lSearchStart - 1, strSearch.Length)
