@@ -9,8 +9,6 @@ Public Class frmChapter1
 		InitializeComponent()
 	End Sub
     
-    Dim app As Application
-
     Private meW As Integer
     Private meH As Integer
     Private tvW As Integer
@@ -99,7 +97,6 @@ Public Class frmChapter1
         cnn.ConnectionString = strCon
         cnn.Open()
 
-        Dim cmbStrCon As String
         Dim strSelect As String
 
         ' The join gives one row per lesson of chapter 1, so ch_title and ch_desc repeat on every

@@ -1,5 +1,4 @@
 Partial Public Class frmChapter2
-    Dim app As System.Windows.Forms.Application
 
     Public Sub New()
         MyBase.New()
@@ -18,7 +17,7 @@ Partial Public Class frmChapter2
         Dim strSQL As String
         Dim rsNum As New ADODB.Recordset
 
-        strCnn = "Provider=Microsoft.Jet.OleDb.4.0; Data Source=" & app.StartupPath & "\reankhmer.mdb"
+        strCnn = "Provider=Microsoft.Jet.OleDb.4.0; Data Source=" & Application.StartupPath & "\reankhmer.mdb"
         cnn.ConnectionString = strCnn
         cnn.Open()
 
@@ -80,11 +79,11 @@ Partial Public Class frmChapter2
 
         lblLesson.Text = ""
         lblLesson.Text = lblLes_hide.Text
-        aFlash.Movie = app.StartupPath & "\flash\spelling\" & lblFlash_hide.Text
+        aFlash.Movie = Application.StartupPath & "\flash\spelling\" & lblFlash_hide.Text
 
 
         txtExample.Text = rst.Fields("article").Value
-        exFlash.Movie = app.StartupPath & "\flash\spelling\" & rst.Fields("getLink").Value
+        exFlash.Movie = Application.StartupPath & "\flash\spelling\" & rst.Fields("getLink").Value
 
 
         txtVocabulary.Text = rst.Fields("vocabulary").Value

@@ -12,8 +12,6 @@ Public Class frmChapter4
 
     End Sub
 
-    Dim app As Windows.Forms.Application
-
     Dim cnn As New ADODB.Connection
     Dim rst As New ADODB.Recordset
     Dim rst_t As New ADODB.Recordset

@@ -1,6 +1,5 @@
 Imports System.Runtime.InteropServices
 Public Class frmChapter5
-    Dim app As Windows.Forms.Application
     '*************
     'The lesson recordsets stay open while their lesson is shown; the others are closed once read,
     'and the connection closes with the form

@@ -18,7 +18,6 @@ Public Class frmDictionary
     Dim wH As Integer
 
     Dim cnn As New OleDb.OleDbConnection
-    Dim app As Application
     Dim da As New OleDb.OleDbDataAdapter
     Dim ds As New DataSet
 
@@ -28,7 +27,6 @@ Public Class frmDictionary
         cnn.ConnectionString = "Provider=Microsoft.Jet.OleDb.4.0;" & ("Data Source=" & (Application.StartupPath & "\reankhmer.mdb"))
         cnn.Open()
 
-        Dim app As Application
         Dim cmd As New OleDb.OleDbCommand("Select * From tblDictionary", cnn)
         Dim da As OleDb.OleDbDataAdapter
         Dim dr As OleDb.OleDbDataReader = cmd.ExecuteReader

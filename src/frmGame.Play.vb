@@ -112,7 +112,6 @@ Partial Public Class frmGame
         'txt2
         If Len(txtTyping.Text) < Len(txt2.Text) And isType2 = False Then
             w = Trim(txt2.Text)
-            Dim typ As String = Trim(txtTyping.Text)
             If w.Substring(0, Len(txtTyping.Text)) = Trim(txtTyping.Text) Then
                 txt2.ForeColor = Color.Red
             Else
@@ -191,7 +190,6 @@ Partial Public Class frmGame
         'txt_5
         If Len(txtTyping.Text) < Len(txt5.Text) And isType5 = False Then
             w = Trim(txt5.Text)
-            Dim typ As String = Trim(txtTyping.Text)
             If w.Substring(0, Len(txtTyping.Text)) = Trim(txtTyping.Text) Then
 
                 txt5.ForeColor = Color.Red

@@ -27,7 +27,6 @@ Public Class frmGrammar
         Dim rectPrintingArea As RectangleF
         Dim fmt As StringFormat
         Dim numLines, numChars As Integer
-        Dim s As SizeF
         Dim strContent As String
         ' Printing uses its own font, separate from the Khmer OS System font shown on screen.
         Dim fntPrint As New Font("Verdana", 10)

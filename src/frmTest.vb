@@ -1,7 +1,5 @@
 Public Class frmTest
 
-    Private app As System.Windows.Forms.Application
-
     Public Sub New()
         MyBase.New()
 

@@ -40,7 +40,6 @@ Public Class frmUserGame
             If rdoPhrase.Checked = True Then varType = 2
             Me.Hide()
             Dim Frm As frmGame = New frmGame
-            Dim varMF As frmMain = New frmMain
 
             Frm.txtName.Text = UserName
             Frm.lblType.Text = CStr(varType)
