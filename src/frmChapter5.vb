@@ -41,7 +41,7 @@ Public Class frmChapter5
         Dim intCommand As String
         Dim intReturnString As String
         intCommand = "PLAY """ & filename & """"
-        intReturnString = CStr(0)
+        intReturnString = "0"
         intret = mciSendString(intCommand, intReturnString, 0, 0)
     End Sub
     Private Sub stopSound(ByVal filename As String)
@@ -49,7 +49,7 @@ Public Class frmChapter5
         Dim intCommand As String
         Dim intReturnString As String
         intCommand = "STOP """ & filename & """"
-        intReturnString = CStr(0)
+        intReturnString = "0"
         intret = mciSendString(intCommand, intReturnString, 0, 0)
     End Sub
     Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClose.Click
@@ -307,7 +307,7 @@ Public Class frmChapter5
         Else
             gRank = "So poor. Start the lesson again and try again. Be patient!"
         End If
-        MsgBox("Your score is " & CStr(getScore) & vbCrLf & gRank, MsgBoxStyle.Information, "Conversation :: Test Result")
+        MsgBox("Your score is " & getScore & vbCrLf & gRank, MsgBoxStyle.Information, "Conversation :: Test Result")
     End Sub
 
     Private Sub cmdIntroduction_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdIntroduction.Click

@@ -24,7 +24,7 @@ Public Class frmDictionary
     Private Sub frmDictionary_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' The database file is expected beside the executable.
-        cnn.ConnectionString = "Provider=Microsoft.Jet.OleDb.4.0;" & ("Data Source=" & (Application.StartupPath & "\reankhmer.mdb"))
+        cnn.ConnectionString = "Provider=Microsoft.Jet.OleDb.4.0;" & "Data Source=" & Application.StartupPath & "\reankhmer.mdb"
         cnn.Open()
 
         Dim cmd As New OleDb.OleDbCommand("Select * From tblDictionary", cnn)
@@ -141,7 +141,7 @@ Public Class frmDictionary
         ' Static so the position survives between pages of one print job.
         Static intCurrentChar As Integer
         Dim font As New Font("Khmer OS System", 12)
-        Dim strContent As String = CType(lstWord.SelectedItem & vbTab & " : " & lblMeaning.Text, String)
+        Dim strContent As String = lstWord.SelectedItem & vbTab & " : " & lblMeaning.Text
 
         Dim rectPrintingArea As RectangleF
         Dim intPageLines As Integer

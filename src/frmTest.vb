@@ -1380,10 +1380,10 @@ Public Class frmTest
             If mn > 0 Then
                 ' The total adds one point per second left. With a score of 126 and 40 seconds
                 ' left, this shows 260 seconds used and a total of 166.
-                MsgBox("Excellent! You have finished grouping the consonant in " & CStr(300 - mn) & " seconds." & vbCrLf & _
-                "You still have time " & CStr(mn) & " seconds. " & vbCrLf & _
-                "Your complete score is " & CStr(score) & "." & vbCrLf & _
-                "Your total score is " & CStr(score + mn) & ".", vbInformation, "Result :: Excellent")
+                MsgBox("Excellent! You have finished grouping the consonant in " & (300 - mn) & " seconds." & vbCrLf & _
+                "You still have time " & mn & " seconds. " & vbCrLf & _
+                "Your complete score is " & score & "." & vbCrLf & _
+                "Your total score is " & (score + mn) & ".", vbInformation, "Result :: Excellent")
                 ' mn goes back to 300 so the next Start runs a full five minutes. txtTime keeps
                 ' showing the old value until the next tick.
                 mn = 300
@@ -1393,7 +1393,7 @@ Public Class frmTest
                 cmdStart_Click(sender, e)
             ElseIf mn = 0 Then
                 MsgBox("Very Good! You have finished grouping the consonant in 300 seconds." & vbCrLf & _
-                "Your complete score is " & CStr(score) & ".", vbInformation, "Result :: Very Good")
+                "Your complete score is " & score & ".", vbInformation, "Result :: Very Good")
                 mn = 300
                 cmdStart_Click(sender, e)
             End If
@@ -1420,22 +1420,22 @@ Public Class frmTest
         Select Case sc
             Case Is > 100
                 Return "Excellent! even you haven't finish all groups but well done. Try more to." & vbCrLf & _
-                "Your score is " & CStr(sc)
+                "Your score is " & sc
             Case Is > 90
                 Return "Very Good! Great! Take another time to try so can be the best." & vbCrLf & _
-                "Your score is " & CStr(sc)
+                "Your score is " & sc
             Case Is > 80
                 Return "Good! Be patient to study Khmer Language hard, ok?." & vbCrLf & _
-                "Your score is " & CStr(sc)
+                "Your score is " & sc
             Case Is > 65
                 Return "Fair Good! You need more practise should go to Chapter 1." & vbCrLf & _
-                "Your score is " & CStr(sc)
+                "Your score is " & sc
             Case Is > 50
                 Return "Passed! But you must try one by one with Chapter 1." & vbCrLf & _
-                "Your score is " & CStr(sc)
+                "Your score is " & sc
             Case Is <= 50
                 Return "Failed! Try and don't be shy about that because Khmer Language is also difficult." & vbCrLf & _
-                "Your score is " & CStr(sc)
+                "Your score is " & sc
             Case Else
         End Select
     End Function
