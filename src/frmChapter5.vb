@@ -18,8 +18,8 @@ Public Class frmChapter5
     Const SND_LOOP = 8
     Const SND_ASYNC = 1
     Dim cnn As New ADODB.Connection
-    Dim rst As New ADODB.RecordSet
-    Dim rst_t As New ADODB.RecordSet
+    Dim rst As New ADODB.Recordset
+    Dim rst_t As New ADODB.Recordset
     Dim getIntro, sound1, sound2, test_check As String
     Dim num_quest, clickNum, getScore As Integer
 
@@ -62,7 +62,7 @@ Public Class frmChapter5
 
     Private Sub frmChapter5_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim sCn As String
-        Dim rst_c As New ADODB.RecordSet
+        Dim rst_c As New ADODB.Recordset
         sCn = "Provider=Microsoft.Jet.OleDb.4.0; Data Source=" & Windows.Forms.Application.StartupPath & "\reankhmer.mdb"
         cnn.ConnectionString = sCn
         cnn.Open()
@@ -144,7 +144,7 @@ Public Class frmChapter5
     End Sub
 
     Public Sub queryLes_test()
-        Dim rst_q As New ADODB.RecordSet
+        Dim rst_q As New ADODB.Recordset
         ' The chapter is written as 5 in both queries here, not read from lblNum.
         Dim sTest As String = "Select question,answer,check From tblLesson les, tblChapter ch, tblTest ts, tblTest_res trs Where ch.ch_id=les.ch_id and ch_num=5 and les.les_id=ts.les_id and ts.test_id=trs.test_id and les.les_num=" & CInt(Me.cboLesson.Text) & " ORDER BY rang, test_res_id"
         'this is for select number quest in this chapter
