@@ -24,7 +24,7 @@ Public Class frmChapter1
 
     Dim cnn As New ADODB.Connection
     Dim rst As New ADODB.Recordset
-    Private Sub frmCh1_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Resize
+    Private Sub frmChapter1_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Resize
         lblTitle.Width = Me.Width
     End Sub
 
@@ -88,7 +88,7 @@ Public Class frmChapter1
         valueTobox()
     End Sub
 
-    Private Sub frmLesson_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmChapter1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim strCon As String
         Dim rstSub As New ADODB.Recordset
 
@@ -131,7 +131,7 @@ Public Class frmChapter1
         End With
 
     End Sub
-    Private Sub frmLesson_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Closed
+    Private Sub frmChapter1_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Closed
         ' Closing the connection also closes the recordsets still open on it.
         cnn.Close()
     End Sub

@@ -37,20 +37,20 @@ Public Class frmChapter5
         lngret = sndPlaySound(filename, SND_ASYNC)
     End Sub
     Private Sub pSound(ByVal filename As String)
-        Dim intret As Long
-        Dim intCommand As String
-        Dim intReturnString As String
-        intCommand = "PLAY """ & filename & """"
-        intReturnString = "0"
-        intret = mciSendString(intCommand, intReturnString, 0, 0)
+        Dim lngret As Long
+        Dim strCommand As String
+        Dim strReturnString As String
+        strCommand = "PLAY """ & filename & """"
+        strReturnString = "0"
+        lngret = mciSendString(strCommand, strReturnString, 0, 0)
     End Sub
     Private Sub stopSound(ByVal filename As String)
-        Dim intret As Long
-        Dim intCommand As String
-        Dim intReturnString As String
-        intCommand = "STOP """ & filename & """"
-        intReturnString = "0"
-        intret = mciSendString(intCommand, intReturnString, 0, 0)
+        Dim lngret As Long
+        Dim strCommand As String
+        Dim strReturnString As String
+        strCommand = "STOP """ & filename & """"
+        strReturnString = "0"
+        lngret = mciSendString(strCommand, strReturnString, 0, 0)
     End Sub
     Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClose.Click
         Me.Close()

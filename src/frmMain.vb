@@ -62,30 +62,30 @@ Partial Public Class frmMain
     ''' the title, for example "រៀនខ្មែរ-Rean Khmer - Chapter 1" when nW is 1.
     ''' </summary>
     Private Sub callForm(ByVal nW As Integer)
-        Dim mainform As New frmChapter1
+        Dim childForm As New frmChapter1
         ' Setting MdiParent needs this form to be an MDI container, which the designer sets with
         ' IsMdiContainer.
-        mainform.MdiParent = Me
-        mainform.Text = Me.Text & " - Chapter " & nW.ToString
-        mainform.Show()
+        childForm.MdiParent = Me
+        childForm.Text = Me.Text & " - Chapter " & nW.ToString
+        childForm.Show()
     End Sub
     ''' <summary>
     ''' frmChapter2 serves chapters 2 and 3; the chapter number reaches it only through lblNum.
     ''' </summary>
     Private Sub callForm_2(ByVal nW As Integer)
-        Dim mainform As New frmChapter2
-        mainform.MdiParent = Me
-        mainform.Text = Me.Text & " - Chapter " & nW.ToString
+        Dim childForm As New frmChapter2
+        childForm.MdiParent = Me
+        childForm.Text = Me.Text & " - Chapter " & nW.ToString
         ' Set before Show, so the number is in place when the child form's Load event runs.
-        mainform.lblNum.Text = nW.ToString
-        mainform.Show()
+        childForm.lblNum.Text = nW.ToString
+        childForm.Show()
     End Sub
 
     Private Sub mnuToolDictionary_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuToolDictionary.Click
-        Dim mainform As New frmDictionary
-        mainform.MdiParent = Me
-        mainform.Text = Me.Text & " - Khmer-English Dictionary"
-        mainform.Show()
+        Dim childForm As New frmDictionary
+        childForm.MdiParent = Me
+        childForm.Text = Me.Text & " - Khmer-English Dictionary"
+        childForm.Show()
     End Sub
 
     Private Sub mnuFileExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuFileExit.Click
@@ -98,10 +98,10 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub tbaDictionary_Disposed(ByVal sender As Object, ByVal e As System.EventArgs)
-        Dim mainform As New frmDictionary
-        mainform.MdiParent = Me
-        mainform.Text = Me.Text & " - Khmer-English Dictionary"
-        mainform.Show()
+        Dim childForm As New frmDictionary
+        childForm.MdiParent = Me
+        childForm.Text = Me.Text & " - Khmer-English Dictionary"
+        childForm.Show()
     End Sub
 
     Private Sub mnuLCh1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuLCh1.Click
@@ -112,10 +112,10 @@ Partial Public Class frmMain
     ''' No title is set, so the game window keeps its own text.
     ''' </summary>
     Private Sub mnuPractiseGame_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPractiseGame.Click
-        Dim mainform As New frmUserGame
-        mainform.MdiParent = Me
+        Dim childForm As New frmUserGame
+        childForm.MdiParent = Me
 
-        mainform.Show()
+        childForm.Show()
 
     End Sub
 
@@ -132,9 +132,9 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub mnuToolGrammar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuToolGrammar.Click
-        Dim mainform As New frmGrammar
-        mainform.MdiParent = Me
-        mainform.Show()
+        Dim childForm As New frmGrammar
+        childForm.MdiParent = Me
+        childForm.Show()
 
     End Sub
 
@@ -236,34 +236,34 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub mnuCh4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuCh4.Click
-        Dim mainform As New frmChapter4
-        mainform.MdiParent = Me
-        mainform.Show()
+        Dim childForm As New frmChapter4
+        childForm.MdiParent = Me
+        childForm.Show()
     End Sub
 
     Private Sub mnuSupport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSupport.Click
-        Dim mainform As New frmSupport
-        mainform.MdiParent = Me
-        mainform.Show()
+        Dim childForm As New frmSupport
+        childForm.MdiParent = Me
+        childForm.Show()
 
     End Sub
 
     Private Sub mnuDraw_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDraw.Click
-        Dim mainform As New frmFreeDrawing
-        mainform.MdiParent = Me
-        mainform.Show()
+        Dim childForm As New frmFreeDrawing
+        childForm.MdiParent = Me
+        childForm.Show()
     End Sub
 
     Private Sub mnuToolKhmer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuToolKhmer.Click
-        Dim mainform As New frmKhmerLanguage
-        mainform.MdiParent = Me
-        mainform.Show()
+        Dim childForm As New frmKhmerLanguage
+        childForm.MdiParent = Me
+        childForm.Show()
     End Sub
 
     Private Sub mnuHelpUs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuHelpUs.Click
-        Dim mainform As New frmAboutUs
-        mainform.MdiParent = Me
-        mainform.Show()
+        Dim childForm As New frmAboutUs
+        childForm.MdiParent = Me
+        childForm.Show()
     End Sub
 
     ''' <summary>
@@ -275,9 +275,9 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub mnuCh5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuCh5.Click
-        Dim mainform As New frmChapter5
-        mainform.MdiParent = Me
-        mainform.Show()
+        Dim childForm As New frmChapter5
+        childForm.MdiParent = Me
+        childForm.Show()
 
     End Sub
 
@@ -286,24 +286,24 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub mnuHelpReanKhmer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuHelpReanKhmer.Click
-        Dim mainform As New frmFirst
-        mainform.MdiParent = Me
+        Dim childForm As New frmFirst
+        childForm.MdiParent = Me
         ' Set before Show, so frmFirst already has the value when its Load event runs.
-        mainform.lblFirst.Text = "1"
+        childForm.lblFirst.Text = "1"
 
-        mainform.Show()
+        childForm.Show()
     End Sub
 
     Private Sub mnuHelpApp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuHelpApp.Click
-        Dim mainform As New frmHelp
-        mainform.MdiParent = Me
-        mainform.Show()
+        Dim childForm As New frmHelp
+        childForm.MdiParent = Me
+        childForm.Show()
     End Sub
 
     Private Sub mnuPractiseTest_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPractiseTest.Click
-        Dim mainform As New frmTest
-        mainform.MdiParent = Me
-        mainform.Show()
+        Dim childForm As New frmTest
+        childForm.MdiParent = Me
+        childForm.Show()
     End Sub
 
 End Class
