@@ -29,7 +29,6 @@ Public Class frmTest
         ' 33 entries, indexes 0 to 32, one per consonant box.
         getImg = New Image(32) {}
         Dim s As String
-        Dim rstTest As New ADODB.Recordset
         ' The Jet 4.0 OLE DB provider is 32-bit only, so the process must run as x86 to open the
         ' database. The file is looked for next to the executable.
         s = "Provider=Microsoft.Jet.OleDb.4.0; Data Source=" & Application.StartupPath & "\reankhmer.mdb"

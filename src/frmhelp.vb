@@ -79,23 +79,23 @@ Public Class frmHelp
         End With
     End Sub
     Private Sub cboSubContents_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboSubContents.SelectedIndexChanged
-        Dim a As Integer
+        Dim index As Integer
         ' Find starts at the top of the text, so this always selects the first match.
-        a = rtbHelp.Find(Me.cboSubContents.Text, RichTextBoxFinds.None)
-        If a = -1 Then
+        index = rtbHelp.Find(Me.cboSubContents.Text, RichTextBoxFinds.None)
+        If index = -1 Then
             MsgBox("Not found!", MsgBoxStyle.Information, "Not found")
         Else
-            rtbHelp.Select(a, Me.cboSubContents.Text.Length)
+            rtbHelp.Select(index, Me.cboSubContents.Text.Length)
             rtbHelp.ScrollToCaret()
         End If
     End Sub
     Private Sub cmdSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSearch.Click
-        Dim a As Integer
-        a = Me.rtbHelp.Find(txtSearch.Text, RichTextBoxFinds.None)
-        If a = -1 Then
+        Dim index As Integer
+        index = Me.rtbHelp.Find(txtSearch.Text, RichTextBoxFinds.None)
+        If index = -1 Then
             MsgBox("Search Not found!", MsgBoxStyle.Information, "Not found")
         Else
-            rtbHelp.Select(a, txtSearch.Text.Length)
+            rtbHelp.Select(index, txtSearch.Text.Length)
             rtbHelp.ScrollToCaret()
         End If
     End Sub
